@@ -1,0 +1,3 @@
+Public Class frmGuid
+
+End Class
