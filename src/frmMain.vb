@@ -1,16 +1,17 @@
 Public Class frmMain
     Dim out_state As Boolean = False
     Dim freq As Integer = 1
+    Dim last_freq As Integer = 0
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         timCom.Start()
     End Sub
     ''' <summary>
     ''' last_freq only moves while output is on, so a change made while off is sent on the first
     ''' tick after switching on. Because freq starts at 1 and last_freq at 0, the first tick with
-    ''' output on always sends.
+    ''' output on always sends. 切断 switches output off and clears last_freq, so this holds again
+    ''' after reconnecting.
     ''' </summary>
     Private Sub timCom_Tick(sender As Object, e As EventArgs) Handles timCom.Tick
-        Static last_freq As Integer = 0
         print_freq()
         If out_state Then
             btnOut.BackColor = Color.LightGreen
@@ -70,6 +71,8 @@ Public Class frmMain
             Else
                 '切断処理
                 aki_usbio.closeDevice()
+                out_state = False
+                last_freq = 0
                 btnOut.Enabled = False
 
                 U1.Enabled = False

@@ -123,6 +123,22 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Public Sub Reconnecting_after_disconnect_with_output_on_starts_off_and_sends_again()
+        f.btnCom.PerformClick()
+        f.btnOut.PerformClick()
+        Pump(Function() f.btnOut.BackColor = Drawing.Color.LightGreen)
+        f.btnCom.PerformClick()
+        f.btnCom.PerformClick()
+        Pump(Nothing, 300)
+        Assert.Equal(Drawing.Color.Gainsboro, f.btnOut.BackColor)
+        f.btnOut.PerformClick()
+        Pump(Function() f.btnOut.BackColor = Drawing.Color.LightGreen)
+        f.btnCom.PerformClick()
+        Assert.Equal({"addr 000 cmd 0001 data 0", "addr 000 cmd 1100 data 1",
+                      "addr 000 cmd 0001 data 0", "addr 000 cmd 1100 data 1"}, Frames())
+    End Sub
+
+    <Fact>
     Public Sub Guide_link_opens_the_guide()
         Dim link As LinkLabel = f.LinkLabel1
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
