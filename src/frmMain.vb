@@ -138,14 +138,14 @@ Public Class frmMain
     ''' </summary>
     Private Sub print_freq()
         Dim f As String = freq.ToString.PadLeft(8, "0")
-        l1.Text = Mid(f.ToString, 8, 1)
-        l2.Text = Mid(f.ToString, 7, 1)
-        l3.Text = Mid(f.ToString, 6, 1)
-        l4.Text = Mid(f.ToString, 5, 1)
-        l5.Text = Mid(f.ToString, 4, 1)
-        l6.Text = Mid(f.ToString, 3, 1)
-        l7.Text = Mid(f.ToString, 2, 1)
-        l8.Text = Mid(f.ToString, 1, 1)
+        l1.Text = Mid(f, 8, 1)
+        l2.Text = Mid(f, 7, 1)
+        l3.Text = Mid(f, 6, 1)
+        l4.Text = Mid(f, 5, 1)
+        l5.Text = Mid(f, 4, 1)
+        l6.Text = Mid(f, 3, 1)
+        l7.Text = Mid(f, 2, 1)
+        l8.Text = Mid(f, 1, 1)
     End Sub
     ''' <summary>
     ''' Switching off sends nothing. Ticks just stop sending frequencies.
